@@ -38,6 +38,17 @@ Public Class GameTests
         Next
         AssertRoundOver(game)
         Assert.Equal("", game.l4.Text)
+        ' Rnd starts from the same seed at each launch; New Number must still draw other numbers.
+        game.upperbound = 1000000
+        Dim firstDraws As New List(Of String)
+        For Each launch In {1, 2}
+            Rnd(-1)
+            Threading.Thread.Sleep(50)
+            game.bNNumber.PerformClick()
+            game.bTmtn.PerformClick()
+            firstDraws.Add(Game1.My.MyProject.Forms.Dialog1.l2.Text)
+        Next
+        Assert.NotEqual(firstDraws(0), firstDraws(1))
     End Sub
 
     <Fact>
