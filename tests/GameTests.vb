@@ -1,4 +1,9 @@
 Public Class GameTests
+    ' Mono aborts at exit when xunit's runner starts the first thread timer as the process ends, so start one here.
+    Shared Sub New()
+        Threading.Tasks.Task.Delay(1).Wait()
+    End Sub
+
     ' Fresh default instances, as the program's My.Forms hands them out, with Form1 shown as at start.
     Private Function StartGame() As Game1.Form1
         Game1.My.MyProject.Forms.Form1 = Nothing
