@@ -1,7 +1,7 @@
 Public Class Form2
     Private Sub bSave_Click(sender As Object, e As EventArgs) Handles bSave.Click
         ' Equal bounds are rejected too, so a saved range holds at least two numbers.
-        If nudMinNumber.Value > nudMaxNumber.Value Or nudMinNumber.Value = nudMaxNumber.Value Then
+        If nudMinNumber.Value >= nudMaxNumber.Value Then
             MessageBox.Show("The Value that you entered is not valid!", "Not valid!", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
             Form1.upperbound = nudMaxNumber.Value
