@@ -23,7 +23,7 @@ Partial Class Dialog1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.l1 = New System.Windows.Forms.Label()
-        Me.l2 = New System.Windows.Forms.Label()
+        Me.lNumber = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
         'l1
@@ -35,20 +35,20 @@ Partial Class Dialog1
         Me.l1.TabIndex = 0
         Me.l1.Text = "My number was:"
         '
-        'l2
+        'lNumber
         '
-        Me.l2.AutoSize = True
-        Me.l2.Location = New System.Drawing.Point(98, 9)
-        Me.l2.Name = "l2"
-        Me.l2.Size = New System.Drawing.Size(0, 13)
-        Me.l2.TabIndex = 1
+        Me.lNumber.AutoSize = True
+        Me.lNumber.Location = New System.Drawing.Point(98, 9)
+        Me.lNumber.Name = "lNumber"
+        Me.lNumber.Size = New System.Drawing.Size(0, 13)
+        Me.lNumber.TabIndex = 1
         '
         'Dialog1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(184, 31)
-        Me.Controls.Add(Me.l2)
+        Me.Controls.Add(Me.lNumber)
         Me.Controls.Add(Me.l1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
@@ -63,5 +63,5 @@ Partial Class Dialog1
     End Sub
 
     Friend WithEvents l1 As Label
-    Friend WithEvents l2 As Label
+    Friend WithEvents lNumber As Label
 End Class

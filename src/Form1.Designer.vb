@@ -26,8 +26,8 @@ Partial Class Form1
         Me.l1 = New System.Windows.Forms.Label()
         Me.bSubmit = New System.Windows.Forms.Button()
         Me.bNNumber = New System.Windows.Forms.Button()
-        Me.l3 = New System.Windows.Forms.Label()
-        Me.l4 = New System.Windows.Forms.Label()
+        Me.lMadeIt = New System.Windows.Forms.Label()
+        Me.lHint = New System.Windows.Forms.Label()
         Me.bSettings = New System.Windows.Forms.Button()
         Me.bTmtn = New System.Windows.Forms.Button()
         CType(Me.nudMain, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -71,25 +71,25 @@ Partial Class Form1
         Me.bNNumber.Text = "New Number!"
         Me.bNNumber.UseVisualStyleBackColor = True
         '
-        'l3
+        'lMadeIt
         '
-        Me.l3.AutoSize = True
-        Me.l3.BackColor = System.Drawing.Color.Black
-        Me.l3.ForeColor = System.Drawing.Color.White
-        Me.l3.Location = New System.Drawing.Point(326, 8)
-        Me.l3.Name = "l3"
-        Me.l3.Size = New System.Drawing.Size(66, 13)
-        Me.l3.TabIndex = 6
-        Me.l3.Text = "You made it!"
-        Me.l3.Visible = False
+        Me.lMadeIt.AutoSize = True
+        Me.lMadeIt.BackColor = System.Drawing.Color.Black
+        Me.lMadeIt.ForeColor = System.Drawing.Color.White
+        Me.lMadeIt.Location = New System.Drawing.Point(326, 8)
+        Me.lMadeIt.Name = "lMadeIt"
+        Me.lMadeIt.Size = New System.Drawing.Size(66, 13)
+        Me.lMadeIt.TabIndex = 6
+        Me.lMadeIt.Text = "You made it!"
+        Me.lMadeIt.Visible = False
         '
-        'l4
+        'lHint
         '
-        Me.l4.AutoSize = True
-        Me.l4.Location = New System.Drawing.Point(15, 6)
-        Me.l4.Name = "l4"
-        Me.l4.Size = New System.Drawing.Size(0, 13)
-        Me.l4.TabIndex = 7
+        Me.lHint.AutoSize = True
+        Me.lHint.Location = New System.Drawing.Point(15, 6)
+        Me.lHint.Name = "lHint"
+        Me.lHint.Size = New System.Drawing.Size(0, 13)
+        Me.lHint.TabIndex = 7
         '
         'bSettings
         '
@@ -117,8 +117,8 @@ Partial Class Form1
         Me.ClientSize = New System.Drawing.Size(480, 111)
         Me.Controls.Add(Me.bTmtn)
         Me.Controls.Add(Me.bSettings)
-        Me.Controls.Add(Me.l4)
-        Me.Controls.Add(Me.l3)
+        Me.Controls.Add(Me.lHint)
+        Me.Controls.Add(Me.lMadeIt)
         Me.Controls.Add(Me.bNNumber)
         Me.Controls.Add(Me.bSubmit)
         Me.Controls.Add(Me.l1)
@@ -137,9 +137,9 @@ Partial Class Form1
     Friend WithEvents l1 As Label
     Friend WithEvents bSubmit As Button
     Friend WithEvents bNNumber As Button
-    Friend WithEvents l3 As Label
+    Friend WithEvents lMadeIt As Label
     Friend WithEvents bSettings As Button
     Friend WithEvents bTmtn As Button
     Public WithEvents nudMain As NumericUpDown
-    Public WithEvents l4 As Label
+    Public WithEvents lHint As Label
 End Class

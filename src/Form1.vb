@@ -4,18 +4,18 @@ Public Class Form1
     Public lowerbound As Integer = 1
     Private Sub bSubmit_Click(sender As Object, e As EventArgs) Handles bSubmit.Click
         If nudMain.Value < randomValue Then
-            l4.Text = "Higher!"
+            lHint.Text = "Higher!"
         ElseIf nudMain.Value > randomValue Then
-            l4.Text = "Lower!"
+            lHint.Text = "Lower!"
         End If
 
         ' A correct guess ends the round; only New Number enables input again.
         If nudMain.Value = randomValue Then
-            l3.Visible = True
+            lMadeIt.Visible = True
             nudMain.Enabled = False
             bSubmit.Enabled = False
             bTmtn.Enabled = False
-            l4.ResetText()
+            lHint.ResetText()
         End If
     End Sub
 
@@ -27,24 +27,24 @@ Public Class Form1
         randomValue = CInt(Math.Floor((upperbound - lowerbound + 1) * Rnd())) + lowerbound
         bSubmit.Enabled = True
         nudMain.Enabled = True
-        l3.Visible = False
+        lMadeIt.Visible = False
         bTmtn.Enabled = True
-        l4.ResetText()
+        lHint.ResetText()
     End Sub
 
     Private Sub bSettings_Click(sender As Object, e As EventArgs) Handles bSettings.Click
         Form2.Show()
-        l4.ResetText()
+        lHint.ResetText()
     End Sub
 
     Private Sub bTmtn_Click(sender As Object, e As EventArgs) Handles bTmtn.Click
-        Dialog1.l2.Text = randomValue
+        Dialog1.lNumber.Text = randomValue
         Dialog1.Show()
-        l3.Visible = True
+        lMadeIt.Visible = True
         nudMain.Enabled = False
         bSubmit.Enabled = False
         bTmtn.Enabled = False
-        l4.Text = ""
+        lHint.Text = ""
     End Sub
 
 End Class

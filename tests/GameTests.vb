@@ -15,7 +15,7 @@ Public Class GameTests
     End Function
 
     Private Sub AssertRoundOver(game As Game1.Form1)
-        Assert.True(game.l3.Visible)
+        Assert.True(game.lMadeIt.Visible)
         Assert.False(game.nudMain.Enabled)
         Assert.False(game.bSubmit.Enabled)
         Assert.False(game.bTmtn.Enabled)
@@ -32,9 +32,9 @@ Public Class GameTests
             Dim guess = (low + high) \ 2
             game.nudMain.Value = guess
             game.bSubmit.PerformClick()
-            If game.l3.Visible Then Exit Do
-            answers(guess) = game.l4.Text
-            If game.l4.Text = "Higher!" Then low = guess + 1 Else high = guess - 1
+            If game.lMadeIt.Visible Then Exit Do
+            answers(guess) = game.lHint.Text
+            If game.lHint.Text = "Higher!" Then low = guess + 1 Else high = guess - 1
             Assert.True(low <= high, "the answers lead away from the number")
         Loop
         Dim number = CInt(game.nudMain.Value)
@@ -42,7 +42,7 @@ Public Class GameTests
             Assert.Equal(If(answer.Key < number, "Higher!", "Lower!"), answer.Value)
         Next
         AssertRoundOver(game)
-        Assert.Equal("", game.l4.Text)
+        Assert.Equal("", game.lHint.Text)
         ' Rnd starts from the same seed at each launch; New Number must still draw other numbers.
         game.upperbound = 1000000
         Dim firstDraws As New List(Of String)
@@ -51,7 +51,7 @@ Public Class GameTests
             Threading.Thread.Sleep(50)
             game.bNNumber.PerformClick()
             game.bTmtn.PerformClick()
-            firstDraws.Add(Game1.My.MyProject.Forms.Dialog1.l2.Text)
+            firstDraws.Add(Game1.My.MyProject.Forms.Dialog1.lNumber.Text)
         Next
         Assert.NotEqual(firstDraws(0), firstDraws(1))
     End Sub
@@ -63,10 +63,10 @@ Public Class GameTests
         game.bTmtn.PerformClick()
         Dim dialog = Game1.My.MyProject.Forms.Dialog1
         Assert.True(dialog.Visible)
-        Assert.InRange(CInt(dialog.l2.Text), 1, 100)
+        Assert.InRange(CInt(dialog.lNumber.Text), 1, 100)
         AssertRoundOver(game)
         game.bNNumber.PerformClick()
-        Assert.False(game.l3.Visible)
+        Assert.False(game.lMadeIt.Visible)
         Assert.True(game.nudMain.Enabled And game.bSubmit.Enabled And game.bTmtn.Enabled)
     End Sub
 
@@ -85,7 +85,7 @@ Public Class GameTests
         For i = 1 To 40
             game.bNNumber.PerformClick()
             game.bTmtn.PerformClick()
-            drawn.Add(Game1.My.MyProject.Forms.Dialog1.l2.Text)
+            drawn.Add(Game1.My.MyProject.Forms.Dialog1.lNumber.Text)
         Next
         Assert.Equal({"10", "11"}, drawn.OrderBy(Function(n) n))
     End Sub
