@@ -21,9 +21,9 @@ Public Class Form1
 
     Private Sub bNNumber_Click(sender As Object, e As EventArgs) Handles bNNumber.Click
 
+        Randomize()
         ' Rnd returns a value from 0 up to but not including 1, so this gives lowerbound to
         ' upperbound inclusive; with 1 and 100, 0 to 99 plus 1.
-        Randomize()
         randomValue = CInt(Math.Floor((upperbound - lowerbound + 1) * Rnd())) + lowerbound
         bSubmit.Enabled = True
         nudMain.Enabled = True
