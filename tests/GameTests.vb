@@ -26,7 +26,7 @@ Public Class GameTests
         Dim game = StartGame()
         game.bNNumber.PerformClick()
         Assert.True(game.nudMain.Enabled And game.bSubmit.Enabled And game.bTmtn.Enabled)
-        Dim low = 1, high = 100
+        Dim low = game.lowerbound, high = game.upperbound
         Dim answers As New Dictionary(Of Integer, String)
         Do
             Dim guess = (low + high) \ 2
@@ -63,7 +63,7 @@ Public Class GameTests
         game.bTmtn.PerformClick()
         Dim dialog = Game1.My.MyProject.Forms.Dialog1
         Assert.True(dialog.Visible)
-        Assert.InRange(CInt(dialog.lNumber.Text), 1, 100)
+        Assert.InRange(CInt(dialog.lNumber.Text), game.lowerbound, game.upperbound)
         AssertRoundOver(game)
         game.bNNumber.PerformClick()
         Assert.False(game.lMadeIt.Visible)
